@@ -31,6 +31,9 @@ Partial Class MLCSearch
         decimalCount = Val(_HospitalDto.HospitalDecimal)
         If Not IsPostBack Then
             txtPatientID.Focus()
+            ' Bound to an empty source, the grid shows its header row (ShowHeaderWhenEmpty).
+            grdPatients.DataSource = New DataTable()
+            grdPatients.DataBind()
         End If
     End Sub
 
