@@ -222,7 +222,8 @@ Namespace ASP
         Public Sub __DataBind__control11(ByVal sender As Object, ByVal e As System.EventArgs)
             Dim target As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
             Dim container As System.Web.UI.IDataItemContainer = CType(target.BindingContainer, System.Web.UI.IDataItemContainer)
-            target.SetDataBoundString(0, System.Convert.ToString(container.DataItemIndex + 1, System.Globalization.CultureInfo.CurrentCulture))
+            ' Mono counts DataItemIndex from the page's first row, so the rows of the pages before are added.
+            target.SetDataBoundString(0, System.Convert.ToString(grdPatients.PageIndex * grdPatients.PageSize + container.DataItemIndex + 1, System.Globalization.CultureInfo.CurrentCulture))
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCode()> _
