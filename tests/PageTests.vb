@@ -9,8 +9,17 @@ Public Class PageTests
         client.DefaultRequestHeaders.UserAgent.ParseAdd("Mozilla/5.0 Chrome/120.0")
     End Sub
 
+    Private Shared ReadOnly connectionString As String = XDocument.Load("Web.config").Descendants("add").First(Function(e) e.@name = "MLC").@connectionString
+
+    ' What the entries refer to, once for all the tests.
+    Shared Sub New()
+        Execute("insert into SALUTATION values (@p0, @p1) on conflict do nothing", "TMR", "Mr.")
+        Execute("insert into MLCTYPE values (@p0, @p1) on conflict do nothing", "TRTA", "Road accident")
+        Execute("insert into DOCTOR values (@p0, @p1) on conflict do nothing", "TD1", "Dr. Rao")
+        Execute("insert into USERS values (@p0, @p1) on conflict do nothing", "TU1", "ann")
+    End Sub
+
     Private Shared Sub Execute(ByVal sql As String, ParamArray values() As Object)
-        Dim connectionString As String = XDocument.Load("Web.config").Descendants("add").First(Function(e) e.@name = "MLC").@connectionString
         Using connection As New NpgsqlConnection(connectionString), command As New NpgsqlCommand(sql, connection)
             For i As Integer = 0 To values.Length - 1
                 command.Parameters.AddWithValue("p" & i, values(i))
@@ -21,10 +30,6 @@ Public Class PageTests
     End Sub
 
     Private Shared Sub AddEntry(ByVal hoCode As String, ByVal slNo As Integer, ByVal ptNo As String, ByVal name As String, ByVal arrival As Date)
-        Execute("insert into SALUTATION values (@p0, @p1) on conflict do nothing", "TMR", "Mr.")
-        Execute("insert into MLCTYPE values (@p0, @p1) on conflict do nothing", "TRTA", "Road accident")
-        Execute("insert into DOCTOR values (@p0, @p1) on conflict do nothing", "TD1", "Dr. Rao")
-        Execute("insert into USERS values (@p0, @p1) on conflict do nothing", "TU1", "ann")
         Execute("insert into PATIENT values (@p0, @p1, @p2) on conflict do nothing", ptNo, "TMR", name)
         Execute("insert into MLCENTRY values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8)", hoCode, slNo, ptNo, arrival, "TRTA", "TD1", "Main road " & slNo, "Police", "TU1")
     End Sub
