@@ -84,7 +84,7 @@ Public Class PageTests
     Public Sub Search_ByIdNameAndDate_ShowsTheHospitalsMatchingEntries()
         SignIn("T2")
         AddEntry("T2", 1, "0000000721", "Anita Varma", #12/14/2026#)
-        AddEntry("T2", 2, "PX721", "Ravi Kumar", #12/15/2026#)
+        AddEntry("T2", 2, "PX721", "Ravi <Kumar>", #12/15/2026#)
         AddEntry("T2X", 3, "0000000721", "Anita Varma", #12/14/2026#)
         Search("721", "", "")
         Assert.Equal("0000000721", Field("txtPatientID"))
@@ -93,6 +93,7 @@ Public Class PageTests
         Assert.Equal("1", SlNos())
         Search("", "", "15/12/2026")
         Assert.Equal("2", SlNos())
+        Assert.Contains(">Mr. Ravi &lt;Kumar&gt;</span>", page)
         Search("px721", "ravi", "15/12/2026")
         Assert.Equal("2", SlNos())
     End Sub

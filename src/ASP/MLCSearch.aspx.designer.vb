@@ -320,7 +320,7 @@ Namespace ASP
             Dim target As System.Web.UI.WebControls.Label = CType(sender, System.Web.UI.WebControls.Label)
             Dim container As System.Web.UI.IDataItemContainer = CType(target.BindingContainer, System.Web.UI.IDataItemContainer)
             CType(target, System.Web.UI.IAttributeAccessor).SetAttribute("title", System.Convert.ToString((Me.Eval("SAC_ALIAS").ToString().Replace(".", "") & ". ") & Me.Eval("PTC_PTNAME"), System.Globalization.CultureInfo.CurrentCulture))
-            target.Text = System.Convert.ToString((Me.Eval("SAC_ALIAS").ToString().Replace(".", "") & ". ") & Me.Eval("PTC_PTNAME"), System.Globalization.CultureInfo.CurrentCulture)
+            target.Text = System.Web.HttpUtility.HtmlEncode(System.Convert.ToString((Me.Eval("SAC_ALIAS").ToString().Replace(".", "") & ". ") & Me.Eval("PTC_PTNAME"), System.Globalization.CultureInfo.CurrentCulture))
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCode()> _
