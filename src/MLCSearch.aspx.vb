@@ -54,6 +54,7 @@ Partial Class MLCSearch
     End Sub
 
     Protected Sub btnPatientSearch_Click(sender As Object, e As EventArgs) Handles btnPatientSearch.Click
+        grdPatients.PageIndex = 0
         SearchMLC()
     End Sub
 
@@ -72,7 +73,7 @@ Partial Class MLCSearch
                 strCriteria += " and MLCENTRY.PT_NO = '" & patientNo.Replace("'", "''") & "'"
             End If
             If txtPatientName.Value <> "" Then
-                strCriteria += " and  lower(trim(PTC_PTNAME)) like '%" & txtPatientName.Value.ToLower().Replace("'", "''") & "%'"
+                strCriteria += " and  lower(trim(PTC_PTNAME)) like '%" & txtPatientName.Value.Trim().ToLower().Replace("'", "''") & "%'"
             End If
 
             If txtArrdate.Value <> "" Then
