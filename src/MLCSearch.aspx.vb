@@ -22,7 +22,6 @@ Partial Class MLCSearch
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        Dim _genFun As New GenFunction
         _genFun.CheckSession()
 
 
@@ -59,7 +58,6 @@ Partial Class MLCSearch
     End Sub
 
     Private Sub SearchMLC()
-        Dim GenFunction As New GenFunction()
         Dim PatientBll As New PatientBLL()
         Dim strCriteria As String = ""
         If txtPatientID.Value.Trim() <> "" Or txtPatientName.Value.Trim() <> "" Or txtArrdate.Value <> "" Then
@@ -79,7 +77,7 @@ Partial Class MLCSearch
             If txtArrdate.Value <> "" Then
                 Dim arrDt As DateTime
                 ' An invalid date stops before any query, leaving the grid as it was.
-                If Not GenFunction.ConvertToDate(txtArrdate.Value, arrDt, "dd/MM/yyyy") Then
+                If Not _genFun.ConvertToDate(txtArrdate.Value, arrDt, "dd/MM/yyyy") Then
                     RunScript("ShowError('Warning','Enter valid Arrival date ')")
                     txtArrdate.Focus()
                     Exit Sub
