@@ -420,7 +420,6 @@ Namespace ASP
         Private Sub __BuildControl__control8(ByVal __ctrl As System.Web.UI.WebControls.DataControlFieldCollection)
             Dim serialField As System.Web.UI.WebControls.TemplateField = __BuildControl__control9()
             __ctrl.Add(serialField)
-            Dim userField As System.Web.UI.WebControls.BoundField
             Dim arrivalField As System.Web.UI.WebControls.BoundField = __BuildControl__control12()
             __ctrl.Add(arrivalField)
             Dim caseNumberField As System.Web.UI.WebControls.BoundField = __BuildControl__control13()
@@ -437,7 +436,7 @@ Namespace ASP
             __ctrl.Add(placeField)
             Dim broughtField As System.Web.UI.WebControls.BoundField = __BuildControl__control25()
             __ctrl.Add(broughtField)
-            userField = __BuildControl__control26()
+            Dim userField As System.Web.UI.WebControls.BoundField = __BuildControl__control26()
             __ctrl.Add(userField)
         End Sub
 
